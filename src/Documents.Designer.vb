@@ -1,6 +1,42 @@
 Partial Class Documents
     Inherits BurtonSoftware.ThemeKit.ThemeForm
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents myDtView As DirectoryTreeview.DirectoryTreeview
+    Friend WithEvents lstvMyComputer As System.Windows.Forms.ListView
+    Friend WithEvents cmnuFileOptions As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ThemeToolStrip1 As BurtonSoftware.ThemeKit.ThemeToolStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents AddSelectFileToListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClearListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmallIconsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LargeIconsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TitleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
     Friend WithEvents AddToTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GoToTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClearTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

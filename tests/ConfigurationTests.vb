@@ -1,0 +1,35 @@
+Imports System.Xml
+
+Public Class ConfigurationTests
+
+    Private Shared Function ConfigValue(ByVal key As String) As String
+        Dim doc As New XmlDocument
+        doc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+        Return doc.SelectSingleNode("/configuration/appSettings/add[@key='" & key & "']").Attributes("value").Value
+    End Function
+
+    <Fact>
+    Public Sub ReadAppSettingsShowsThePasswordDecrypted()
+        Using form As New FrmConfiguration
+            form.ReadAppSettings()
+
+            Dim row As DataRow = form.Dtable.Select("[Configuration Name] = 'DatabasePassword'")(0)
+            Assert.Equal("Desk#2026", row(1))
+            Assert.Equal(8, form.Dtable.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateAppSettingsWritesTheChangedValueToTheConfigFile()
+        Dim before As String = ConfigValue("SQLServerBackupDirectory")
+        Using form As New FrmConfiguration
+            Try
+                form.UpdateAppSettings("SQLServerBackupDirectory", "/tmp/elsewhere/")
+                Assert.Equal("/tmp/elsewhere/", ConfigValue("SQLServerBackupDirectory"))
+            Finally
+                form.UpdateAppSettings("SQLServerBackupDirectory", before)
+            End Try
+        End Using
+    End Sub
+
+End Class
