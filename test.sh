@@ -17,7 +17,7 @@ server=$(stubs/SqlServer/start-server.sh "$config")
 trap 'kill "$server"' EXIT
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-mono "$runner" tests/bin/Debug/net48/VirtualDesk.Tests.dll -noshadow | tee /tmp/virtualdesk-tests.log
+timeout 300 mono "$runner" tests/bin/Debug/net48/VirtualDesk.Tests.dll -noshadow | tee /tmp/virtualdesk-tests.log
 status=${PIPESTATUS[0]}
 set -e
 awk -F'[:,] *' '/Total:/ { print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed" }' /tmp/virtualdesk-tests.log | tail -n 1

@@ -24,7 +24,7 @@ Public Class BackupManager
                     ElseIf x = "DatabaseUser" Then
                         UserName = n1.Attributes(1).Value
                     ElseIf x = "DatabasePassword" Then
-                        Password = n1.Attributes(1).Value
+                        Password = New Encrypt().decryption(n1.Attributes(1).Value)
                     ElseIf x = "DatabaseServer" Then
                         sqlServer = n1.Attributes(1).Value
                     ElseIf x = "SQLServerBackupDirectory" Then
@@ -120,7 +120,7 @@ Public Class BackupManager
             'here call detachdb.
             DetachDb()
             Dim filenametozip As String = SQLServerDataDirectory & databasename & ".mdf"
-            Dim outPathname As String = OUTPATH & zipfilename & ".zip"
+            Dim outPathname As String = IO.Path.Combine(OUTPATH, zipfilename & ".zip")
             If outPathname.Length = 0 Then
                 MessageBox.Show("No name specified", "Zip file name error")
                 Return False

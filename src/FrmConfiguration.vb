@@ -191,9 +191,9 @@ Public Class FrmConfiguration
             Dim x As String
             x = dgConfiguration.Rows(e.RowIndex).Cells(1).Value
             dgConfiguration.Rows(e.RowIndex).Cells(1).Value = doCrypt.encryption(x)
-            ' The cell is encrypted here, and UpdateAppSettings also encrypts any DatabasePassword
-            ' value before writing it.
-            UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, dgConfiguration.Rows(e.RowIndex).Cells(1).Value)
+            ' The cell shows the encrypted text; UpdateAppSettings encrypts the typed value once
+            ' before writing it.
+            UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, x)
         Else
             UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, dgConfiguration.Rows(e.RowIndex).Cells(1).Value)
         End If

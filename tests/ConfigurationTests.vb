@@ -32,4 +32,32 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    Private Shared Sub EditCell(ByVal form As FrmConfiguration, ByVal key As String, ByVal value As String)
+        Dim grid As DataGridView = form.dgConfiguration
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = key)
+        grid.CurrentCell = row.Cells(1)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = value
+        grid.EndEdit()
+    End Sub
+
+    <Fact>
+    Public Sub EditingThePasswordInTheGridStoresItEncryptedOnce()
+        Using form As New FrmConfiguration
+            form.Show()
+            Try
+                EditCell(form, "DatabasePassword", "Changed#1")
+                EditCell(form, "Configure", "Later")
+
+                Dim data As New Data
+                data.GetConfigData()
+                Assert.Equal("Changed#1", data.Password)
+                Assert.Equal("Later", ConfigValue("Configure"))
+            Finally
+                form.UpdateAppSettings("DatabasePassword", "Desk#2026")
+                form.UpdateAppSettings("Configure", "False")
+            End Try
+        End Using
+    End Sub
+
 End Class
