@@ -1147,4 +1147,319 @@ Partial Public Class Documents
         Me.ResumeLayout(False)
 
     End Sub
+
+    Private Const SearchHint As String = "Type Search Criteria"
+    Private Const ColumnHint As String = "Select Column For Search"
+
+    ''' <summary>The DataPropertyName of the column chosen for searching, Nothing until one is clicked.</summary>
+    Private searchColumn As String
+    ''' <summary>The checked-out document and the working file it was written to.</summary>
+    Private checkedOutId As Integer
+    Private workingFile As String
+
+    Private Sub Documents_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadRepository()
+    End Sub
+
+    ''' <summary>Fills the repositories, their tree and the documents.</summary>
+    Friend Sub LoadRepository()
+        TbL_DOC_CATTableAdapter1.Fill(DsTempList.TBL_DOC_CAT)
+        TbL_DOC_SUB_CATTableAdapter1.Fill(DsTempList.TBL_DOC_SUB_CAT)
+        TreeViewRepository.Nodes.Clear()
+        For Each category As DsTempList.TBL_DOC_CATRow In DsTempList.TBL_DOC_CAT
+            Dim node As TreeNode = TreeViewRepository.Nodes.Add(category.DOC_CAT_ID.ToString(), category.DOC_CAT_TYPE, 0)
+            For Each subCategory As DsTempList.TBL_DOC_SUB_CATRow In DsTempList.TBL_DOC_SUB_CAT.Select("DOC_CAT_ID = " & category.DOC_CAT_ID)
+                node.Nodes.Add(subCategory.DOC_SUB_CAT_ID.ToString(), subCategory.DOC_SUB_CAT_TYPE, 1)
+            Next
+        Next
+        TreeViewRepository.ExpandAll()
+        RefreshDocuments()
+    End Sub
+
+    ''' <summary>Reloads V_DOCUMENTS and the current document's comments, staying on the same row.</summary>
+    Friend Sub RefreshDocuments()
+        Dim position As Integer = VDOCUMENTSBindingSource.Position
+        V_DOCUMENTSTableAdapter.Fill(DsTempList.V_DOCUMENTS)
+        VDOCUMENTSBindingSource.Position = position
+        ShowComments()
+    End Sub
+
+    Friend Sub ShowComments()
+        Dim document As DsTempList.V_DOCUMENTSRow = CurrentDocument()
+        If document Is Nothing Then
+            DsTempList.TBL_DOC_COMMENT.Clear()
+        Else
+            TBL_DOC_COMMENTTableAdapter.FillByCOMMENT_DOC_ID(DsTempList.TBL_DOC_COMMENT, document.DOC_ID)
+        End If
+    End Sub
+
+    Friend Function CurrentDocument() As DsTempList.V_DOCUMENTSRow
+        If VDOCUMENTSBindingSource.Position < 0 OrElse VDOCUMENTSBindingSource.Position >= VDOCUMENTSBindingSource.Count Then Return Nothing
+        Return CType(CType(VDOCUMENTSBindingSource.Current, DataRowView).Row, DsTempList.V_DOCUMENTSRow)
+    End Function
+
+    ''' <summary>The document's row of TBL_DOC as the repository now holds it.</summary>
+    Private Function RepositoryDocument(ByVal id As Integer) As DsTempList.TBL_DOCRow
+        TbL_DOCTableAdapter1.FillByDOC_ID(DsTempList.TBL_DOC, id)
+        Return DsTempList.TBL_DOC.FindByDOC_ID(id)
+    End Function
+
+    Private Sub VirtualMnu_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VirtualMnu.SelectedIndexChanged
+        Dim computer As Boolean = VirtualMnu.SelectedNavigationPage Is NppComputer
+        pnlMyCompter.Visible = computer
+        pnlRepository.Visible = Not computer
+    End Sub
+
+#Region " Search "
+
+    Private Sub dgDocuments_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDocuments.Click, dgDocuments.CellContentClick
+        ShowComments()
+        If dgDocuments.CurrentCell IsNot Nothing Then SelectSearchColumn(dgDocuments.CurrentCell.ColumnIndex)
+    End Sub
+
+    Friend Sub SelectSearchColumn(ByVal columnIndex As Integer)
+        searchColumn = dgDocuments.Columns(columnIndex).DataPropertyName
+        lblColumn.Text = dgDocuments.Columns(columnIndex).HeaderText
+    End Sub
+
+    ''' <summary>Shows the documents whose search column contains the typed text; False when there is no column or no text.</summary>
+    Friend Function SearchDocuments() As Boolean
+        If searchColumn Is Nothing OrElse txtSearch.Text.Trim() = "" OrElse txtSearch.Text = SearchHint Then Return False
+        Dim text As String = System.Text.RegularExpressions.Regex.Replace(txtSearch.Text.Trim(), "[\[\]*%]", "[$0]").Replace("'", "''")
+        ' Mono keeps the position of the unfiltered list, so the first row is made current first.
+        VDOCUMENTSBindingSource.MoveFirst()
+        VDOCUMENTSBindingSource.Filter = "Convert([" & searchColumn & "], 'System.String') LIKE '%" & text & "%'"
+        ShowComments()
+        Return True
+    End Function
+
+    Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+        If Not SearchDocuments() Then
+            MessageBox.Show("Click a column of the documents and type what to search for.", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Friend Sub ClearFilter()
+        VDOCUMENTSBindingSource.RemoveFilter()
+        searchColumn = Nothing
+        lblColumn.Text = ColumnHint
+        txtSearch.Text = SearchHint
+        txtSearch.ForeColor = Color.DarkGray
+        ShowComments()
+    End Sub
+
+    Private Sub btnClearFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearFilter.Click
+        ClearFilter()
+    End Sub
+
+#End Region
+
+#Region " Documents "
+
+    ''' <summary>Writes the document's DOC as DOC_NAME and DOC_EXT into the folder; returns the file.</summary>
+    Friend Function WriteDocument(ByVal folder As String, ByVal document As DsTempList.TBL_DOCRow) As String
+        Directory.CreateDirectory(folder)
+        Dim file As String = Path.Combine(folder, document.DOC_NAME & document.DOC_EXT)
+        IO.File.WriteAllBytes(file, document.DOC)
+        Return file
+    End Function
+
+    ''' <summary>Opens the file with the program the system associates with it.</summary>
+    Private Sub OpenFile(ByVal file As String)
+        Try
+            Process.Start(file)
+        Catch ex As Exception
+            MessageBox.Show("No program could open " & file & "." & vbNewLine & ex.Message, "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
+    End Sub
+
+    ''' <summary>False, after a message, when no document is selected.</summary>
+    Private Function HasDocument() As Boolean
+        If CurrentDocument() IsNot Nothing Then Return True
+        MessageBox.Show("Select a document first.", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Return False
+    End Function
+
+    Private Sub btnViewDocument_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewDocument.Click
+        If HasDocument() Then OpenFile(WriteDocument(Path.Combine(Path.GetTempPath(), "VirtualDesk", "View"), RepositoryDocument(CurrentDocument().DOC_ID)))
+    End Sub
+
+    ''' <summary>Checks the current document out into a working file; Nothing when it is already in use.</summary>
+    Friend Function CheckOut() As String
+        Dim row As DsTempList.TBL_DOCRow = RepositoryDocument(CurrentDocument().DOC_ID)
+        If Not row.IsDOC_INUSENull() AndAlso row.DOC_INUSE Then Return Nothing
+        row.DOC_INUSE = True
+        TbL_DOCTableAdapter1.Update(row)
+        checkedOutId = row.DOC_ID
+        workingFile = WriteDocument(Path.Combine(Path.GetTempPath(), "VirtualDesk", "Work"), row)
+        btn_editDoc.DropDown = cmsCkeckin
+        RefreshDocuments()
+        Return workingFile
+    End Function
+
+    Private Sub btn_editDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_editDoc.Click
+        ' While a document is checked out the button only offers the check-in menu.
+        If btn_editDoc.DropDown IsNot Nothing OrElse Not HasDocument() Then Return
+        Dim file As String = CheckOut()
+        If file Is Nothing Then
+            MessageBox.Show("This document is in use. Try again when it has been loaded back to the repository.", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Else
+            OpenFile(file)
+        End If
+    End Sub
+
+    ''' <summary>Ends the check-out: with the working file as the new version, or leaving DOC as it was.</summary>
+    Friend Sub CheckIn(ByVal keepChanges As Boolean)
+        Dim row As DsTempList.TBL_DOCRow = RepositoryDocument(checkedOutId)
+        If keepChanges Then
+            row.DOC = IO.File.ReadAllBytes(workingFile)
+            row.DOC_VERSION += 1
+            row.DOC_DATE = Now
+        End If
+        row.DOC_INUSE = False
+        TbL_DOCTableAdapter1.Update(row)
+        btn_editDoc.DropDown = Nothing
+        RefreshDocuments()
+    End Sub
+
+    Private Sub LoadToRepositoryMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToRepositoryMenuItem.Click
+        CheckIn(True)
+    End Sub
+
+    Private Sub CancelEditingMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelEditingMenuItem.Click
+        CheckIn(False)
+    End Sub
+
+    ''' <summary>Writes the repository's DOC over the working file.</summary>
+    Friend Sub GetLastVersion()
+        IO.File.WriteAllBytes(workingFile, RepositoryDocument(checkedOutId).DOC)
+    End Sub
+
+    Private Sub GetLastMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetLastMenuItem.Click
+        GetLastVersion()
+    End Sub
+
+    ''' <summary>Deletes the current document with its comments.</summary>
+    Friend Sub DeleteDocument()
+        Dim id As Integer = CurrentDocument().DOC_ID
+        TBL_DOC_COMMENTTableAdapter.FillByCOMMENT_DOC_ID(DsTempList.TBL_DOC_COMMENT, id)
+        For Each comment As DataRow In DsTempList.TBL_DOC_COMMENT.Select()
+            comment.Delete()
+        Next
+        TBL_DOC_COMMENTTableAdapter.Update(DsTempList.TBL_DOC_COMMENT)
+        RepositoryDocument(id).Delete()
+        TbL_DOCTableAdapter1.Update(DsTempList.TBL_DOC)
+        RefreshDocuments()
+    End Sub
+
+    Private Sub ThemeButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThemeButton3.Click
+        If Not HasDocument() Then Return
+        If MessageBox.Show("Delete " & CurrentDocument().DOC_NAME & " and its comments from the repository?", "Virtual Desk", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            DeleteDocument()
+        End If
+    End Sub
+
+    ''' <summary>Adds a comment dated today to the current document; False when the title is empty.</summary>
+    Friend Function AddComment(ByVal title As String, ByVal comment As String) As Boolean
+        If title.Trim() = "" Then Return False
+        TBL_DOC_COMMENTTableAdapter.Insert(CurrentDocument().DOC_ID, title.Trim(), comment, Today)
+        ShowComments()
+        Return True
+    End Function
+
+    Private Sub btn_addComment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_addComment.Click
+        If Not HasDocument() Then Return
+        Dim title As String = InputBox("Title of the comment:", "Add Comment")
+        Dim comment As String = InputBox("Comment:", "Add Comment")
+        If Not AddComment(title, comment) Then
+            MessageBox.Show("A comment needs a title.", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub btnCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopy.Click
+        If Not HasDocument() Then Return
+        Dim dialog As New SaveFileDialog With {.FileName = CurrentDocument().DOC_NAME & CurrentDocument().DOC_EXT}
+        If dialog.ShowDialog() = DialogResult.OK Then IO.File.WriteAllBytes(dialog.FileName, CurrentDocument().DOC)
+    End Sub
+
+    ''' <summary>Adds a copy of the current document to the repository as a new document.</summary>
+    Friend Sub DuplicateDocument()
+        Dim row As DsTempList.TBL_DOCRow = RepositoryDocument(CurrentDocument().DOC_ID)
+        TbL_DOCTableAdapter1.Insert(row.DOC_CAT_ID, row.DOC_SUB_CAT_ID, row.DOC, row.DOC_TYPE, row.DOC_DATE, row.DOC_VERSION, row.DOC_NAME, row.DOC_EXT, row.DOC_AUTHOR, row.DOC_SUBJECT, row.DOC_KEYWORDS, If(row.IsDOC_TEXTNull(), Nothing, row.DOC_TEXT), False, Nothing)
+        RefreshDocuments()
+    End Sub
+
+    Private Sub btnDuplicate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDuplicate.Click
+        If HasDocument() Then DuplicateDocument()
+    End Sub
+
+    ''' <summary>The first call opens name, author, subject and keywords to editing; the next saves them and locks them.</summary>
+    Friend Sub EditInformation()
+        Dim boxes As TextBox() = {TextBox2, TextBox3, TextBox4, TextBox5}
+        If TextBox2.ReadOnly Then
+            For Each box As TextBox In boxes
+                box.ReadOnly = False
+            Next
+            btn_EditDocInf.Text = "Save Information"
+            Return
+        End If
+        Dim row As DsTempList.TBL_DOCRow = RepositoryDocument(CurrentDocument().DOC_ID)
+        row.DOC_NAME = TextBox2.Text
+        row.DOC_AUTHOR = TextBox3.Text
+        row.DOC_SUBJECT = TextBox4.Text
+        row.DOC_KEYWORDS = TextBox5.Text
+        TbL_DOCTableAdapter1.Update(row)
+        For Each box As TextBox In boxes
+            box.ReadOnly = True
+        Next
+        btn_EditDocInf.Text = "Edit Information"
+        RefreshDocuments()
+    End Sub
+
+    Private Sub btn_EditDocInf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_EditDocInf.Click
+        If HasDocument() Then EditInformation()
+    End Sub
+
+#End Region
+
+#Region " Temporary list "
+
+    ''' <summary>Adds each file selected in lstvMyComputer to DsTempList.TempList.</summary>
+    Friend Sub AddSelectedFilesToTemporaryList()
+        For Each item As ListViewItem In lstvMyComputer.SelectedItems
+            Dim file As String = item.SubItems(4).Text
+            If Not IO.File.Exists(file) Then Continue For
+            Dim row As DsTempList.TempListRow = DsTempList.TempList.NewTempListRow()
+            row.DOC_PATH = file
+            row.DOC_NAME = Strings.Left(Path.GetFileNameWithoutExtension(file), 50)
+            row.DOC_EXT = Strings.Left(Path.GetExtension(file), 5)
+            row.DOC_TYPE = Strings.Left(item.SubItems(2).Text, 50)
+            row.DOC_DATE = IO.File.GetLastWriteTime(file)
+            row.DOC_CAT_ID = 0
+            row.DOC_SUB_CAT_ID = 0
+            row.DOC_VERSION = 1
+            DsTempList.TempList.AddTempListRow(row)
+        Next
+    End Sub
+
+    Private Sub AddToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToTemporaryListToolStripMenuItem.Click, AddSelectFileToListToolStripMenuItem.Click
+        AddSelectedFilesToTemporaryList()
+    End Sub
+
+    Private Sub GoToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToTemporaryListToolStripMenuItem.Click, EditListToolStripMenuItem.Click
+        Dim dialog As New FrmTemporaryList(DsTempList)
+        If dialog.ShowDialog() = DialogResult.OK Then RefreshDocuments()
+    End Sub
+
+    Private Sub ClearTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTemporaryListToolStripMenuItem.Click, ClearListToolStripMenuItem.Click
+        DsTempList.TempList.Clear()
+    End Sub
+
+    Private Sub FileView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailToolStripMenuItem.Click, ListToolStripMenuItem.Click, SmallIconsToolStripMenuItem.Click, LargeIconsToolStripMenuItem.Click, TitleToolStripMenuItem.Click
+        Dim items As Object() = {LargeIconsToolStripMenuItem, DetailToolStripMenuItem, SmallIconsToolStripMenuItem, ListToolStripMenuItem, TitleToolStripMenuItem}
+        lstvMyComputer.View = CType(Array.IndexOf(items, sender), View)
+    End Sub
+
+#End Region
+
 End Class
