@@ -2,7 +2,6 @@
 ' database at <data directory>/<database>.mdf, created from the schema script when missing. It
 ' changes only what SQLite can't read in the SQL the program sends ([dbo]. prefixes, IDENTITY
 ' keys, SCOPE_IDENTITY()) and handles CREATE PROCEDURE, USE, BACKUP and RESTORE itself.
-Imports System.Data
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
