@@ -71,6 +71,7 @@ Public Class SqlEngine
     Private Const Options As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
     Private Shared ReadOnly Name As String = "(\[[^\]]+\]|@\w+|[\w.]+)"
     Private Shared ReadOnly FileValue As String = "(N?'(?:[^']|'')*'|@\w+)"
+    Private Shared ReadOnly CreateProcedure As String = "^\s*CREATE\s+PROC(?:EDURE)?\s+" & Name & "(.*?)\bAS\b\s*(.*)$"
 
     Public Sub New(ByVal dataDirectory As String, ByVal backupDirectory As String, ByVal schemaFile As String)
         _dataDirectory = dataDirectory
@@ -106,6 +107,7 @@ Public Class SqlEngine
         Dim connection As New SqliteConnection("Data Source=" & path & ";Version=3")
         connection.Open()
         Run(connection, "PRAGMA foreign_keys = ON", Nothing)
+        Run(connection, "CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, body TEXT)", Nothing)
         If create Then
             Dim state As New SqlSessionState With {.Database = database}
             For Each batch As String In Regex.Split(File.ReadAllText(_schemaFile), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
@@ -203,7 +205,6 @@ Public Class SqlEngine
         Try
             Dim connection As SqliteConnection = SessionConnection(state)
             Dim body As String = Nothing
-            Run(connection, "CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, body TEXT)", Nothing)
             Using reader As SqliteDataReader = OpenReader(connection, "SELECT body FROM __procedures WHERE name = @name", New Dictionary(Of String, Object) From {{"@name", Unqualified(procedure)}})
                 If reader.Read() Then body = reader.GetString(0)
             End Using
@@ -218,8 +219,7 @@ Public Class SqlEngine
     Private Function Execute(ByVal state As SqlSessionState, ByVal connection As SqliteConnection, ByVal sql As String, ByVal parameters As Dictionary(Of String, Object)) As List(Of StatementResult)
         Dim results As New List(Of StatementResult)
         sql = StripComments(sql)
-        Dim procedure As Match = Regex.Match(sql, "^\s*CREATE\s+PROC(?:EDURE)?\s+" & Name & "(.*?)\bAS\b\s*(.*)$", Options)
-        Dim statements As List(Of String) = If(procedure.Success, New List(Of String) From {sql}, SplitStatements(sql))
+        Dim statements As List(Of String) = If(Regex.IsMatch(sql, CreateProcedure, Options), New List(Of String) From {sql}, SplitStatements(sql))
         For Each statement As String In statements
             Try
                 results.Add(ExecuteStatement(state, connection, statement, parameters))
@@ -235,10 +235,9 @@ Public Class SqlEngine
     End Function
 
     Private Function ExecuteStatement(ByVal state As SqlSessionState, ByVal connection As SqliteConnection, ByVal statement As String, ByVal parameters As Dictionary(Of String, Object)) As StatementResult
-        Dim match As Match = Regex.Match(statement, "^\s*CREATE\s+PROC(?:EDURE)?\s+" & Name & "(.*?)\bAS\b\s*(.*)$", Options)
+        Dim match As Match = Regex.Match(statement, CreateProcedure, Options)
         If match.Success Then
             connection = If(connection, SessionConnection(state))
-            Run(connection, "CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, body TEXT)", Nothing)
             Run(connection, "INSERT OR REPLACE INTO __procedures (name, body) VALUES (@name, @body)",
                 New Dictionary(Of String, Object) From {{"@name", Unqualified(match.Groups(1).Value)}, {"@body", match.Groups(3).Value}})
             Return New StatementResult
