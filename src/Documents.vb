@@ -1217,6 +1217,14 @@ Partial Public Class Documents
         If dgDocuments.CurrentCell IsNot Nothing Then SelectSearchColumn(dgDocuments.CurrentCell.ColumnIndex)
     End Sub
 
+    Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
+
+    End Sub
+
+    Private Sub DGCOMMENTS_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGCOMMENTS.CellContentClick
+
+    End Sub
+
     Friend Sub SelectSearchColumn(ByVal columnIndex As Integer)
         searchColumn = dgDocuments.Columns(columnIndex).DataPropertyName
         lblColumn.Text = dgDocuments.Columns(columnIndex).HeaderText
@@ -1442,22 +1450,13 @@ Partial Public Class Documents
         Next
     End Sub
 
-    Private Sub AddToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToTemporaryListToolStripMenuItem.Click, AddSelectFileToListToolStripMenuItem.Click
+    Private Sub AddToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToTemporaryListToolStripMenuItem.Click
         AddSelectedFilesToTemporaryList()
     End Sub
 
-    Private Sub GoToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToTemporaryListToolStripMenuItem.Click, EditListToolStripMenuItem.Click
+    Private Sub GoToTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToTemporaryListToolStripMenuItem.Click
         Dim dialog As New FrmTemporaryList(DsTempList)
         If dialog.ShowDialog() = DialogResult.OK Then RefreshDocuments()
-    End Sub
-
-    Private Sub ClearTemporaryListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearTemporaryListToolStripMenuItem.Click, ClearListToolStripMenuItem.Click
-        DsTempList.TempList.Clear()
-    End Sub
-
-    Private Sub FileView_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailToolStripMenuItem.Click, ListToolStripMenuItem.Click, SmallIconsToolStripMenuItem.Click, LargeIconsToolStripMenuItem.Click, TitleToolStripMenuItem.Click
-        Dim items As Object() = {LargeIconsToolStripMenuItem, DetailToolStripMenuItem, SmallIconsToolStripMenuItem, ListToolStripMenuItem, TitleToolStripMenuItem}
-        lstvMyComputer.View = CType(Array.IndexOf(items, sender), View)
     End Sub
 
 #End Region

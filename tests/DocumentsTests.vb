@@ -29,6 +29,8 @@ Public Class DocumentsTests
 
         Dim repository As TreeNode = _form.TreeViewRepository.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "screen-open")
         Assert.Equal("screen-open files", repository.Nodes(0).Text)
+        Dim general As TreeNode = _form.TreeViewRepository.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "General")
+        Assert.Equal("General", general.Nodes(0).Text)
         Assert.Equal(id, _form.CurrentDocument().DOC_ID)
     End Sub
 

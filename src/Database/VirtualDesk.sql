@@ -1,5 +1,5 @@
 -- Virtual Desk database: the tables, view and procedures the program uses. Plain T-SQL, batches
--- separated by GO. No seed rows.
+-- separated by GO. A new database holds one repository, General, with one sub repository, General.
 CREATE TABLE dbo.TBL_DOC_CAT (
     DOC_CAT_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     DOC_CAT_TYPE varchar(50) NOT NULL,
@@ -53,6 +53,9 @@ CREATE TABLE dbo.TBL_ACCTOUNT_SECURITY (
     ACCT_DUPLICATE bit NOT NULL,
     ACCT_DOC_SUB_CAT_ID int NOT NULL REFERENCES dbo.TBL_DOC_SUB_CAT (DOC_SUB_CAT_ID)
 );
+GO
+INSERT INTO dbo.TBL_DOC_CAT (DOC_CAT_TYPE, DOC_CAT_DESC, DOC_CAT_ACTIVE) VALUES ('General', 'General', 1);
+INSERT INTO dbo.TBL_DOC_SUB_CAT (DOC_CAT_ID, DOC_SUB_CAT_TYPE, DOC_SUB_CAT_DESC, DOC_SUB_CAT_ACTIVE) VALUES (1, 'General', 'General', 1);
 GO
 CREATE VIEW dbo.V_DOCUMENTS AS
 SELECT TBL_DOC.DOC_ID, TBL_DOC.DOC, TBL_DOC.DOC_TYPE, TBL_DOC.DOC_DATE, TBL_DOC.DOC_VERSION,
