@@ -67,24 +67,17 @@ Namespace SQLDMO
         End Sub
 
         Public Sub DetachDB(ByVal DBName As String, ByVal bCheck As Boolean)
-            Execute("sp_detach_db", New SqlParameter("@dbname", DBName), New SqlParameter("@skipchecks", If(bCheck, "false", "true")))
+            Execute(CommandType.StoredProcedure, "sp_detach_db", New SqlParameter("@dbname", DBName), New SqlParameter("@skipchecks", If(bCheck, "false", "true")))
         End Sub
 
         Public Sub AttachDBWithSingleFile(ByVal DBName As String, ByVal DataFile As String)
-            Execute("sp_attach_single_file_db", New SqlParameter("@dbname", DBName), New SqlParameter("@physname", DataFile))
+            Execute(CommandType.StoredProcedure, "sp_attach_single_file_db", New SqlParameter("@dbname", DBName), New SqlParameter("@physname", DataFile))
         End Sub
 
-        Friend Sub Execute(ByVal procedure As String, ByVal ParamArray parameters As SqlParameter())
-            Using command As New SqlCommand(procedure, Connection)
-                command.CommandType = CommandType.StoredProcedure
-                command.CommandTimeout = 0
-                command.Parameters.AddRange(parameters)
-                command.ExecuteNonQuery()
-            End Using
-        End Sub
-
-        Friend Sub ExecuteBatch(ByVal sql As String, ByVal ParamArray parameters As SqlParameter())
-            Using command As New SqlCommand(sql, Connection)
+        ''' <summary>Runs a stored procedure, or with CommandType.Text a batch, on the connection.</summary>
+        Friend Sub Execute(ByVal commandType As CommandType, ByVal text As String, ByVal ParamArray parameters As SqlParameter())
+            Using command As New SqlCommand(text, Connection)
+                command.CommandType = commandType
                 command.CommandTimeout = 0
                 command.Parameters.AddRange(parameters)
                 command.ExecuteNonQuery()
@@ -101,7 +94,7 @@ Namespace SQLDMO
         Public Property Initialize As Boolean
 
         Public Sub SQLBackup(ByVal server As SQLServer)
-            server.ExecuteBatch("BACKUP DATABASE @database TO DISK = @file WITH " & If(Initialize, "INIT", "NOINIT") & ", DESCRIPTION = @description",
+            server.Execute(CommandType.Text, "BACKUP DATABASE @database TO DISK = @file WITH " & If(Initialize, "INIT", "NOINIT") & ", DESCRIPTION = @description",
                                 New SqlParameter("@database", Database), New SqlParameter("@file", Files), New SqlParameter("@description", If(BackupSetDescription, "")))
         End Sub
     End Class
@@ -113,7 +106,7 @@ Namespace SQLDMO
         Public Property FileNumber As Integer = 1
 
         Public Sub SQLRestore(ByVal server As SQLServer)
-            server.ExecuteBatch("RESTORE DATABASE @database FROM DISK = @file WITH FILE = @number",
+            server.Execute(CommandType.Text, "RESTORE DATABASE @database FROM DISK = @file WITH FILE = @number",
                                 New SqlParameter("@database", Database), New SqlParameter("@file", Files), New SqlParameter("@number", FileNumber))
         End Sub
     End Class

@@ -396,7 +396,7 @@ Public Class SqlEngine
         Return statements
     End Function
 
-    Private Shared Function Unqualified(ByVal name As String) As String
+    Friend Shared Function Unqualified(ByVal name As String) As String
         Return Regex.Replace(name, "^.*\.", "").Trim("["c, "]"c)
     End Function
 

@@ -204,7 +204,7 @@ Public Class TdsSession
         End Try
         Dim parameters As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
         Dim results As List(Of StatementResult)
-        Dim bare As String = procedure.Substring(procedure.LastIndexOf("."c) + 1).Trim("["c, "]"c).ToLowerInvariant()
+        Dim bare As String = SqlEngine.Unqualified(procedure).ToLowerInvariant()
         If procedure = "#" & ProcExecuteSql OrElse bare = "sp_executesql" Then
             For i As Integer = 2 To names.Count - 1
                 parameters(names(i)) = values(i)
