@@ -8,16 +8,16 @@ Public Class BackupManager
     Public SQLServerDataDirectory As String
     Public SQLServerBackupDirectory As String
     ''' <summary>
-    ''' Reads the appSettings entries of the running application's config file, taking attribute 0
-    ''' as the key and attribute 1 as the value. Keys that are absent leave the field at its
-    ''' previous value.
+    ''' Reads the appSettings add entries of the running application's config file, taking
+    ''' attribute 0 as the key and attribute 1 as the value; comments and other nodes are passed
+    ''' over. Keys that are absent leave the field at its previous value.
     ''' </summary>
     Public Function GetConfigData() As Boolean
         Dim docpath As System.Xml.XmlDocument = New System.Xml.XmlDocument
         docpath.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        For Each Node As System.Xml.XmlElement In docpath.DocumentElement
+        For Each Node As System.Xml.XmlNode In docpath.DocumentElement
             If Node.Name = "appSettings" Then
-                For Each n1 As System.Xml.XmlNode In Node.ChildNodes
+                For Each n1 As System.Xml.XmlNode In Node.SelectNodes("add")
                     Dim x As String = n1.Attributes(0).Value
                     If x = "Database" Then
                         databasename = n1.Attributes(1).Value
@@ -80,6 +80,7 @@ Public Class BackupManager
             rest.FileNumber = 1
             rest.SQLRestore(objServer)
             objServer.DisConnect()
+            Return True
         Catch ex As Exception
             MsgBox(ex.ToString)
             MessageBox.Show("Error Ocurre Trying to Restore Backup Database" & vbNewLine & "If This Error Continue. Call For Assistant.", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -94,6 +95,7 @@ Public Class BackupManager
         Dim d As SQLDMO.Database
         objServer.Connect(sqlServer, UserName, Password)
         d = objServer.Databases.ItemByID(databasename)
+        objServer.DisConnect()
 
     End Function
     Public Function DetachDb() As Boolean
@@ -116,9 +118,11 @@ Public Class BackupManager
     End Function
     Public Function CreateZipFiles(ByVal OUTPATH As String, ByVal filename As String) As Boolean
         Dim zipfilename As String = filename
+        Dim detached As Boolean = False
         Try
             'here call detachdb.
             DetachDb()
+            detached = True
             Dim filenametozip As String = SQLServerDataDirectory & databasename & ".mdf"
             Dim outPathname As String = IO.Path.Combine(OUTPATH, zipfilename & ".zip")
             If outPathname.Length = 0 Then
@@ -156,13 +160,14 @@ Public Class BackupManager
             zipOut.Finish()
             zipOut.Close()
 
-            ' The database is reattached on success here and in the Catch, so it goes back online
-            ' whichever step failed.
+            ' The database is reattached on success here, and in the Catch when it was detached,
+            ' so it goes back online whichever later step failed.
             AttachDb()
+            Return True
         Catch ex As Exception
             MessageBox.Show("One Error Occure when try do backup database." & vbNewLine & "Please try again. If error persist contact for support", "Virtual Desk", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
-            AttachDb()
+            If detached Then AttachDb()
 
         End Try
 

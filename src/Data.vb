@@ -59,14 +59,14 @@ Public Class Data
         Dim xmlDoc As New XmlDocument()
         Dim mEncrypt As New Encrypt
         ' Load an XML file into the XmlDocument object.
-        Dim xmlConfigs As XmlElement
+        Dim xmlConfigs As XmlNode
         Dim xmlConfig As XmlNode
         xmlDoc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
         ' load the configs into string varables that will be used to commuicate to the correct database.
 
         For Each xmlConfigs In xmlDoc.DocumentElement
             If xmlConfigs.Name = "appSettings" Then
-                For Each xmlConfig In xmlConfigs.ChildNodes
+                For Each xmlConfig In xmlConfigs.SelectNodes("add")
 
                     key = xmlConfig.Attributes.Item(0).Value
                     Select Case key
@@ -98,7 +98,7 @@ Public Class Data
         ConnStr = "user id=" & UserName & ";" & "data source=" & sqlServer & ";" & "persist security info=true;" & "initial catalog=" & databasename & ";" & "password=" & Password
 
         ' Conexion de los querys
-        StrConn = "Data Source=" & sqlServer & ";" & "database=" & databasename & ";" & "uid=" & UserName & ";" & "pwd=" & Password
+        StrConn = "Provider=SQLOLEDB;" & "Data Source=" & sqlServer & ";" & "database=" & databasename & ";" & "uid=" & UserName & ";" & "pwd=" & Password
         StrConn_opts = "Provider=SQLOLEDB;" & "Data Source=" & sqlServer & ";" & "database=" & databasename & ";" & "uid=" & UserName & ";" & "pwd=" & Password
 
         Return True
@@ -151,11 +151,15 @@ Public Class Data
         End If
 
         SQLCON.Open()
-        SQLCMD = New SqlClient.SqlCommand(strsql)
-        SQLCMD.Connection = SQLCON
-        SQLADP = New SqlClient.SqlDataAdapter(SQLCMD)
-        DSdata = New DataSet(DSName)
-        SQLADP.Fill(DSdata)
+        Try
+            SQLCMD = New SqlClient.SqlCommand(strsql)
+            SQLCMD.Connection = SQLCON
+            SQLADP = New SqlClient.SqlDataAdapter(SQLCMD)
+            DSdata = New DataSet(DSName)
+            SQLADP.Fill(DSdata)
+        Finally
+            SQLCON.Close()
+        End Try
 
     End Sub
 
@@ -168,18 +172,26 @@ Public Class Data
             SQLCON = New SqlClient.SqlConnection(connStr)
         End If
         SQLCON.Open()
-        SQLCMD = New SqlClient.SqlCommand(strsql)
-        SQLCMD.Connection = SQLCON
-        SQLCMD.ExecuteNonQuery() 'Ejecuta la consulta
+        Try
+            SQLCMD = New SqlClient.SqlCommand(strsql)
+            SQLCMD.Connection = SQLCON
+            SQLCMD.ExecuteNonQuery() 'Ejecuta la consulta
+        Finally
+            SQLCON.Close()
+        End Try
     End Sub
 
     Public Sub DS_StoreProcedure(ByVal strsql As String)
         GetConfigData()
-        SQLCON = New SqlClient.SqlConnection(ConnStr)
+        SQLCON = New SqlClient.SqlConnection(If(UseTrust, TrustConnStr, ConnStr))
         SQLCON.Open()
-        SQLCMD = New SqlClient.SqlCommand(strsql)
-        SQLCMD.Connection = SQLCON
-        SQLCMD.ExecuteNonQuery() 'Ejecuta Store procedure
+        Try
+            SQLCMD = New SqlClient.SqlCommand(strsql)
+            SQLCMD.Connection = SQLCON
+            SQLCMD.ExecuteNonQuery() 'Ejecuta Store procedure
+        Finally
+            SQLCON.Close()
+        End Try
     End Sub
 
     'Bindings
@@ -195,13 +207,17 @@ Public Class Data
     'Carga DataSet para reportes
     Public Sub DS_REPORT(ByVal strsql As String, ByVal DSName As String, ByVal TABLENAME As String)
         GetConfigData()
-        SQLCON = New SqlClient.SqlConnection(ConnStr)
+        SQLCON = New SqlClient.SqlConnection(If(UseTrust, TrustConnStr, ConnStr))
         SQLCON.Open()
-        SQLCMD = New SqlClient.SqlCommand(strsql)
-        SQLCMD.Connection = SQLCON
-        SQLADP = New SqlClient.SqlDataAdapter(SQLCMD)
-        DSdata = New DataSet(DSName)
-        SQLADP.Fill(DSdata, TABLENAME)
+        Try
+            SQLCMD = New SqlClient.SqlCommand(strsql)
+            SQLCMD.Connection = SQLCON
+            SQLADP = New SqlClient.SqlDataAdapter(SQLCMD)
+            DSdata = New DataSet(DSName)
+            SQLADP.Fill(DSdata, TABLENAME)
+        Finally
+            SQLCON.Close()
+        End Try
     End Sub
 
     'Carga DataSet para reportes

@@ -16,7 +16,7 @@ Module FileACL
             Dim dSecurity As DirectorySecurity = dInfo.GetAccessControl()
 
             ' Add the FileSystemAccessRule to the security settings. 
-            dSecurity.AddAccessRule(New FileSystemAccessRule(Account, Rights, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
+            dSecurity.AddAccessRule(New FileSystemAccessRule(Account, Rights, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, ControlType))
 
             ' Set the new access settings.
             dInfo.SetAccessControl(dSecurity)
@@ -47,7 +47,7 @@ Module FileACL
             Dim dSecurity As DirectorySecurity = dInfo.GetAccessControl()
 
             ' Remove the FileSystemAccessRule from the security settings. 
-            dSecurity.RemoveAccessRule(New FileSystemAccessRule(Account, Rights, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, AccessControlType.Allow))
+            dSecurity.RemoveAccessRule(New FileSystemAccessRule(Account, Rights, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, PropagationFlags.None, ControlType))
 
             ' Set the new access settings.
             dInfo.SetAccessControl(dSecurity)
@@ -72,7 +72,7 @@ Module FileACL
 
             Dim fInfo As New FileInfo(FileName)
             Dim fSecurity As FileSecurity = fInfo.GetAccessControl()
-            fSecurity.AddAccessRule(New FileSystemAccessRule(Account, Rights, AccessControlType.Allow))
+            fSecurity.AddAccessRule(New FileSystemAccessRule(Account, Rights, ControlType))
             fInfo.SetAccessControl(fSecurity)
 
             Return True
@@ -91,7 +91,7 @@ Module FileACL
 
             Dim fInfo As New FileInfo(FileName)
             Dim fSecurity As FileSecurity = fInfo.GetAccessControl()
-            fSecurity.RemoveAccessRule(New FileSystemAccessRule(Account, Rights, AccessControlType.Allow))
+            fSecurity.RemoveAccessRule(New FileSystemAccessRule(Account, Rights, ControlType))
             fInfo.SetAccessControl(fSecurity)
 
             Return True

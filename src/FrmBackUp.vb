@@ -40,10 +40,11 @@ Public Class FrmBackup
             If lSelectDirectory.SelectedPath.Trim <> "" Then
 
                 Try
-                    ' Passes the name up to the first dot, e.g. "bkVirutaldesk_A_B.bak" becomes
-                    ' "bkVirutaldesk_A_B".
-                    lBackupMgr.CreateZipFiles(lSelectDirectory.SelectedPath.Trim, Mid(Me.txtBackupName.Text, 1, Me.txtBackupName.Text.IndexOf(".")))
-                    MessageBox.Show("Backup Sucessfully Finish.", "Virutal Desk", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' Passes the name up to the last dot, e.g. "bkVirutaldesk_15.12.2026_B.bak" becomes
+                    ' "bkVirutaldesk_15.12.2026_B".
+                    If lBackupMgr.CreateZipFiles(lSelectDirectory.SelectedPath.Trim, Mid(Me.txtBackupName.Text, 1, Me.txtBackupName.Text.LastIndexOf("."))) Then
+                        MessageBox.Show("Backup Sucessfully Finish.", "Virutal Desk", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
                 Catch ex As Exception
                     MessageBox.Show("Back Faild. Please Try Again. If Error Persist Contact for Support", "Virutal Desk", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
@@ -52,6 +53,7 @@ Public Class FrmBackup
 
                 MessageBox.Show("Please Select Directory For Save Backfiles", "Virutal Desk", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
+            lSelectDirectory.Dispose()
 
         End If
 

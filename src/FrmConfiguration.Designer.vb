@@ -67,7 +67,7 @@ Partial Class FrmConfiguration
         '
         'picImageLoading
         '
-        Me.picImageLoading.ErrorImage = Global.VirtualDesk.My.Resources.Resources.bigrotation2
+        Me.picImageLoading.Image = Global.VirtualDesk.My.Resources.Resources.bigrotation2
         Me.picImageLoading.Location = New System.Drawing.Point(5, 3)
         Me.picImageLoading.Name = "picImageLoading"
         Me.picImageLoading.Size = New System.Drawing.Size(39, 33)

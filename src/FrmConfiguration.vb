@@ -49,16 +49,15 @@ Public Class FrmConfiguration
         ' This is the running application's own config file, and UpdateAppSettings rewrites the
         ' same file.
         xmlDoc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        Dim element As XmlElement
-        ' Every child of the config root must be an element, because a comment or other node would
-        ' fail the cast to XmlElement.
+        Dim element As XmlNode
+        ' Comments and other nodes under the config root and in appSettings are passed over.
         For Each element In xmlDoc.DocumentElement
             If element.Name = "appSettings" Then
                 Dim node As XmlNode
-                For Each node In element.ChildNodes
+                For Each node In element.SelectNodes("add")
                     row = Dtable.NewRow
-                    ' Each appSettings child is read as key first and value second, so every entry
-                    ' must carry both attributes in that order.
+                    ' Each add entry is read as key first and value second, so it must carry both
+                    ' attributes in that order.
                     If node.Attributes(0).Value = "DatabasePassword" Then
                         doCrypt = New Encrypt
                         row(0) = node.Attributes(0).Value
@@ -80,11 +79,11 @@ Public Class FrmConfiguration
     Public Function UpdateAppSettings(ByVal KeyName As String, ByVal KeyValue As String)
         Dim xmlDoc As New XmlDocument()
         xmlDoc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        Dim element As XmlElement
+        Dim element As XmlNode
         For Each element In xmlDoc.DocumentElement
             If element.Name = "appSettings" Then
                 Dim node As XmlNode
-                For Each node In element.ChildNodes
+                For Each node In element.SelectNodes("add")
 
                     ' Only an entry whose key matches is changed, but an unknown key still leads
                     ' to a save and a connection string refresh.
@@ -162,6 +161,7 @@ Public Class FrmConfiguration
             Else
 
             End If
+            sqlServerList.Dispose()
             pnlloading.Visible = False
 
         End If

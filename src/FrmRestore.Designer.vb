@@ -138,7 +138,7 @@ Partial Class FrmRestore
         '
         'opfDiag
         '
-        Me.opfDiag.Filter = "ZIP File (*.zip)|SQLData Files (*.mdf)"
+        Me.opfDiag.Filter = "ZIP File (*.zip)|*.zip|SQLData Files (*.mdf)|*.mdf"
         Me.opfDiag.Title = "Get Zip Files With Data Files"
         '
         'Label1

@@ -33,7 +33,7 @@ Partial Class ThreeCalendar
         Me.mcAfter.Location = New System.Drawing.Point(0, 53)
         Me.mcAfter.Name = "mcAfter"
         Me.mcAfter.TabIndex = 5
-        Me.mcAfter.TodayDate = New Date(2008, 5, 23, 0, 0, 0, 0)
+        Me.mcAfter.TodayDate = Date.Today
         '
         'mcCurrent
         '

@@ -12,15 +12,15 @@ Public Class ThreeCalendar
     ''' </summary>
     Public Function getBeforeDate(ByVal CurrentDate As Date, ByVal calendarname As String) As Date
         DoChange = False
-        Dim AfterDate As Date
-        Dim BeforeDate As Date
+        Dim AfterDate As String
+        Dim BeforeDate As String
         Dim isLeapYear As Boolean = False
         Dim day As Integer = DatePart(DateInterval.Day, CurrentDate)
         Dim month As Integer = DatePart(DateInterval.Month, CurrentDate)
         Dim year As Integer = DatePart(DateInterval.Year, CurrentDate)
         If month = 1 And day = 1 Then
-            ' The strings are built in month/day/year order and are converted to Date under the
-            ' current culture.
+            ' The strings are built in month/day/year order and are read as Date in the invariant
+            ' culture, whatever the current one.
             AfterDate = "2" & "/" & day & "/" & year
             BeforeDate = "12" & "/" & day & "/" & year - 1
         ElseIf month = 12 And day = 31 Then
@@ -39,8 +39,8 @@ Public Class ThreeCalendar
             End If
         End If
         mcCurrent.SetDate(CurrentDate)
-        mcAfter.SetDate(AfterDate)
-        mcBefore.SetDate(BeforeDate)
+        mcAfter.SetDate(Date.Parse(AfterDate, Globalization.CultureInfo.InvariantCulture))
+        mcBefore.SetDate(Date.Parse(BeforeDate, Globalization.CultureInfo.InvariantCulture))
         DoChange = True
     End Function
 
@@ -60,8 +60,8 @@ Public Class ThreeCalendar
     End Function
 
     ''' <summary>
-    ''' Returns two comma-separated day numbers for CurrDay, chosen by whether CurrentMonth has 31
-    ''' days.
+    ''' Returns the next and the previous day numbers of CurrDay, comma-separated, chosen by whether
+    ''' CurrentMonth has 31 days. With no year given, February is taken to end on day 28 or 29.
     ''' </summary>
     Public Function GetDaysBeforeAfter(ByVal CurrDay As Integer, ByVal CurrentMonth As Integer) As String
         Dim BeforeAfterDays As String = Nothing
@@ -71,11 +71,11 @@ Public Class ThreeCalendar
             ElseIf CurrDay = 1 Then
                 BeforeAfterDays = "2" & "," & "30"
             Else
-                BeforeAfterDays = CurrDay - 1 & "," & CurrDay + 1
+                BeforeAfterDays = CurrDay + 1 & "," & CurrDay - 1
             End If
         Else
-            If CurrDay = 30 Then
-                BeforeAfterDays = "1" & "," & "29"
+            If CurrDay = 30 Or CurrentMonth = 2 And CurrDay >= 28 Then
+                BeforeAfterDays = "1" & "," & CurrDay - 1
             ElseIf CurrDay = 1 Then
                 BeforeAfterDays = "2" & "," & "30"
             Else

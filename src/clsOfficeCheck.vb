@@ -73,6 +73,7 @@ Public Class clsOfficeCheck
             If registryKey IsNot Nothing Then
                 ' Pull out the value.
                 sKeyValue = registryKey.GetValue(String.Empty).ToString()
+                registryKey.Close()
             End If
         Catch ex As Exception
             Err.Clear()

@@ -40,10 +40,14 @@ Public Class gFrmSQLServer
 
     ''' <summary>
     ''' ItemCheck fires before the check state changes and also fires on uncheck, so sqlselected
-    ''' holds the last item clicked, not necessarily one that stays checked.
+    ''' takes the item being checked and is cleared when that item is unchecked again.
     ''' </summary>
     Private Sub sqllist_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles sqllist.ItemCheck
-        sqlselected = sqllist.Items(e.Index).ToString
+        If e.NewValue = CheckState.Checked Then
+            sqlselected = sqllist.Items(e.Index).ToString
+        ElseIf sqlselected = sqllist.Items(e.Index).ToString Then
+            sqlselected = ""
+        End If
         MsgBox(sqlselected)
     End Sub
 

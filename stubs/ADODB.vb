@@ -15,10 +15,13 @@ Namespace ADODB
             End Get
         End Property
 
-        ''' <summary>Opens the connection; an OLE DB Provider= part is dropped, SqlClient needs none.</summary>
+        ''' <summary>
+        ''' Opens the connection; the OLE DB Provider= part is dropped, SqlClient needs none. A string
+        ''' without one fails: ADO would take the ODBC provider then, which this stand-in does not have.
+        ''' </summary>
         Public Sub Open(ByVal ConnectionString As String)
             Dim builder As New DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
-            builder.Remove("Provider")
+            If Not builder.Remove("Provider") Then Throw New InvalidOperationException("No Provider in the connection string: the ODBC provider that ADO takes then is not in this stand-in.")
             _connection = New SqlConnection(builder.ConnectionString)
             _connection.Open()
         End Sub

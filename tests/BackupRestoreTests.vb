@@ -18,7 +18,7 @@ Public Class BackupRestoreTests
         Scalar("DELETE FROM TBL_DOC WHERE DOC_ID = @p0", id)
         Assert.Null(Scalar("SELECT DOC_NAME FROM TBL_DOC WHERE DOC_ID = @p0", id))
 
-        Manager.RestoreDB("restore-test.bak")
+        Assert.True(Manager.RestoreDB("restore-test.bak"))
 
         Assert.Equal("backup-restore", Scalar("SELECT DOC_NAME FROM TBL_DOC WHERE DOC_ID = @p0", id))
     End Sub
@@ -29,7 +29,7 @@ Public Class BackupRestoreTests
         Directory.CreateDirectory(folder)
         Dim id As Integer = NewDocument("backup-zip", Content(10))
 
-        Manager.CreateZipFiles(folder, "bkVirtualdesk")
+        Assert.True(Manager.CreateZipFiles(folder, "bkVirtualdesk"))
 
         Using zip As New ZipFile(Path.Combine(folder, "bkVirtualdesk.zip"))
             Dim entry As ZipEntry = zip(0)
@@ -38,6 +38,22 @@ Public Class BackupRestoreTests
         End Using
         Assert.Equal("backup-zip", Scalar("SELECT DOC_NAME FROM TBL_DOC WHERE DOC_ID = @p0", id))
         Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub AZipBackupThatCannotDetachReportsFailureAndLeavesTheDatabaseAttached()
+        Dim id As Integer = NewDocument("backup-no-detach", Content(10))
+        Using form As New FrmConfiguration
+            form.UpdateAppSettings("DatabasePassword", "wrong")
+            Try
+                Dim zipped As Boolean = True
+                Answering(Sub() zipped = Manager.CreateZipFiles(Path.GetTempPath(), "bkNoDetach"))
+                Assert.False(zipped)
+            Finally
+                form.UpdateAppSettings("DatabasePassword", "Desk#2026")
+            End Try
+        End Using
+        Assert.Equal("backup-no-detach", Scalar("SELECT DOC_NAME FROM TBL_DOC WHERE DOC_ID = @p0", id))
     End Sub
 
     <Fact>
@@ -60,6 +76,11 @@ Public Class BackupRestoreTests
         Using form As New gFrmSQLServer
             Assert.True(form.getNames())
             Assert.Contains("localhost", form.sqllist.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+
+            Answering(Sub() form.sqllist.SetItemChecked(0, True))
+            Assert.Equal("localhost", form.sqlselected)
+            Answering(Sub() form.sqllist.SetItemChecked(0, False))
+            Assert.Equal("", form.sqlselected)
         End Using
     End Sub
 

@@ -32,6 +32,11 @@ Public Class ConfigurationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub StartupReadsTheConfigureSettingPastCommentsAndClear()
+        Assert.True(New Global.VirtualDesk.My.MyApplication().CheckAppSettings("Configure", "True"))
+    End Sub
+
     Private Shared Sub EditCell(ByVal form As FrmConfiguration, ByVal key As String, ByVal value As String)
         Dim grid As DataGridView = form.dgConfiguration
         Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = key)

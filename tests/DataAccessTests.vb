@@ -40,7 +40,7 @@ Public Class DataAccessTests
 
         Assert.Equal("Desk#2026", data.Password)
         Assert.Equal("user id=virtualdesk;data source=localhost;persist security info=true;initial catalog=VirtualDesk;password=Desk#2026", data.ConnStr)
-        Assert.Equal("Data Source=localhost;database=VirtualDesk;uid=virtualdesk;pwd=Desk#2026", data.StrConn)
+        Assert.Equal("Provider=SQLOLEDB;Data Source=localhost;database=VirtualDesk;uid=virtualdesk;pwd=Desk#2026", data.StrConn)
         Assert.False(data.UseTrust)
     End Sub
 
@@ -48,12 +48,20 @@ Public Class DataAccessTests
     Public Sub CommandsAndReadsRunAgainstTheDatabase()
         Dim data As New Data
         data.DoCammand("INSERT INTO TBL_DOC_CAT (DOC_CAT_TYPE, DOC_CAT_DESC, DOC_CAT_ACTIVE) VALUES ('data-read', 'by Data', 1)")
+        Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
+        data.DS_StoreProcedure("UPDATE TBL_DOC_CAT SET DOC_CAT_DESC = 'by procedure' WHERE DOC_CAT_TYPE = 'data-read'")
+        Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
 
-        data.DS_Read("SELECT DOC_CAT_ID, DOC_CAT_TYPE FROM TBL_DOC_CAT WHERE DOC_CAT_TYPE = 'data-read'", "dsRead")
-        Assert.Equal("data-read", data.DSdata.Tables(0).Rows(0)("DOC_CAT_TYPE"))
+        data.DS_Read("SELECT DOC_CAT_ID, DOC_CAT_TYPE, DOC_CAT_DESC FROM TBL_DOC_CAT WHERE DOC_CAT_TYPE = 'data-read'", "dsRead")
+        Assert.Equal("by procedure", data.DSdata.Tables(0).Rows(0)("DOC_CAT_DESC"))
+        Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
 
         data.DS_REPORT("SELECT DOC_CAT_TYPE FROM TBL_DOC_CAT WHERE DOC_CAT_TYPE = 'data-read'", "dsReport", "Categories")
         Assert.Equal(1, data.DSdata.Tables("Categories").Rows.Count)
+        Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
+
+        Assert.ThrowsAny(Of Exception)(Sub() data.DoCammand("INSERT INTO NO_SUCH_TABLE VALUES (1)"))
+        Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
 
         Dim combo As New ComboBox
         data.BindingDropDown(combo, "DOC_CAT_TYPE", "DOC_CAT_ID", "SELECT DOC_CAT_ID, DOC_CAT_TYPE FROM TBL_DOC_CAT WHERE DOC_CAT_TYPE = 'data-read'")
@@ -63,6 +71,22 @@ Public Class DataAccessTests
         data.DS_FILL_BEFORE("SELECT DOC_CAT_ID FROM TBL_DOC_CAT", "before")
         data.DS_FILL_AFTER("SELECT DOC_CAT_ID FROM TBL_DOC_CAT WHERE DOC_CAT_TYPE = 'data-read'", "after")
         Assert.Equal(1, data.DSdata.Tables(0).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ATrustedConnectionSettingIsUsedForProceduresAndReports()
+        Using form As New FrmConfiguration
+            form.UpdateAppSettings("UserTrustedConnection", "True")
+            Try
+                Dim data As New Data
+                Record.Exception(Sub() data.DS_StoreProcedure("SELECT 1"))
+                Assert.Equal(data.TrustConnStr, data.SQLCON.ConnectionString)
+                Record.Exception(Sub() data.DS_REPORT("SELECT 1", "dsReport", "Report"))
+                Assert.Equal(data.TrustConnStr, data.SQLCON.ConnectionString)
+            Finally
+                form.UpdateAppSettings("UserTrustedConnection", "False")
+            End Try
+        End Using
     End Sub
 
     <Fact>

@@ -39,16 +39,31 @@ Public Class SmallPartsTests
     End Sub
 
     <Theory>
-    <InlineData("2026-12-31", "2026-11-30", "2027-01-31")>
-    <InlineData("2027-01-01", "2026-12-01", "2027-02-01")>
-    <InlineData("2026-03-31", "2026-02-28", "2026-04-30")>
-    Public Sub CalendarsShowTheMonthBeforeAndAfterWithTheDayCapped(ByVal current As String, ByVal before As String, ByVal after As String)
-        Using calendar As New ThreeCalendar
-            calendar.getBeforeDate(Date.Parse(current), "Current")
+    <InlineData("2026-12-31", "2026-11-30", "2027-01-31", "en-US")>
+    <InlineData("2027-01-01", "2026-12-01", "2027-02-01", "en-US")>
+    <InlineData("2026-03-31", "2026-02-28", "2026-04-30", "en-US")>
+    <InlineData("2026-03-31", "2026-02-28", "2026-04-30", "en-GB")>
+    Public Sub CalendarsShowTheMonthBeforeAndAfterWithTheDayCapped(ByVal current As String, ByVal before As String, ByVal after As String, ByVal culture As String)
+        Dim previous As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+        Try
+            Using calendar As New ThreeCalendar
+                calendar.getBeforeDate(Date.Parse(current, Globalization.CultureInfo.InvariantCulture), "Current")
 
-            Assert.Equal(Date.Parse(before), calendar.mcBefore.SelectionStart)
-            Assert.Equal(Date.Parse(current), calendar.mcCurrent.SelectionStart)
-            Assert.Equal(Date.Parse(after), calendar.mcAfter.SelectionStart)
+                Assert.Equal(Date.Parse(before, Globalization.CultureInfo.InvariantCulture), calendar.mcBefore.SelectionStart)
+                Assert.Equal(Date.Parse(current, Globalization.CultureInfo.InvariantCulture), calendar.mcCurrent.SelectionStart)
+                Assert.Equal(Date.Parse(after, Globalization.CultureInfo.InvariantCulture), calendar.mcAfter.SelectionStart)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = previous
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DaysAroundADayComeNextThenPreviousAndFebruaryEndsOnItsLastDay()
+        Using calendar As New ThreeCalendar
+            Assert.Equal("16,14", calendar.GetDaysBeforeAfter(15, 3))
+            Assert.Equal("1,27", calendar.GetDaysBeforeAfter(28, 2))
         End Using
     End Sub
 

@@ -40,6 +40,7 @@ Public Class StatementTests
         procedure.Parameters.Add(New FieldValue(True, "@ACTIVE"))
 
         Assert.Equal("TBL_DOC_CAT_Select @DOC_CAT_ID,@ACTIVE", procedure.GetStatement())
+        Assert.Equal("TBL_DOC_CAT_SelectAll", New StoredProcedure With {.ProcedureName = "TBL_DOC_CAT_SelectAll"}.GetStatement())
     End Sub
 
     <Fact>

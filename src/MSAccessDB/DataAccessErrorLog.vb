@@ -20,7 +20,7 @@ Public NotInheritable Class DataAccessErrorLog
         Catch
             Throw
         Finally
-            w.Close()
+            If w IsNot Nothing Then w.Close()
         End Try
     End Sub
 

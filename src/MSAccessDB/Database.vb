@@ -203,6 +203,7 @@ Public Class Database
         lConn = New OleDbConnection(ConnectionString)
         Try
             Dim objOleDbDataAdapter As OleDbDataAdapter = New OleDbDataAdapter(pQuery, lConn)
+            AddParameters(pParams, objOleDbDataAdapter.SelectCommand.Parameters)
 
             'Create Dataset from method parameters
             lResult = New DataSet()

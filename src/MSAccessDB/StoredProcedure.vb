@@ -3,7 +3,7 @@ Public Class StoredProcedure
     Inherits Statement
 
     Private _procedurename As String
-    Private _parameters As FieldCollection
+    Private _parameters As New FieldCollection
 
     Public Property ProcedureName() As String
         Get
@@ -31,7 +31,6 @@ Public Class StoredProcedure
         Dim lSqlStatement As New System.Text.StringBuilder(_procedurename)
 
         Try
-            ' Parameters must be set before this call, because _parameters starts as Nothing.
             If _parameters.Count > 0 Then
                 lSqlStatement.Append(" ")
             End If

@@ -5,11 +5,11 @@ Partial Friend Class MyApplication
     Public Function CheckAppSettings(ByVal KeyName As String, ByVal KeyValue As String)
         Dim config As New XmlDocument
         config.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        For Each xElement As XmlElement In config.DocumentElement
+        For Each xElement As XmlNode In config.DocumentElement
             Select Case xElement.Name
                 Case "appSettings"
-                    For Each xNode As XmlNode In xElement.ChildNodes
-                        ' Matches by position: first attribute is the key, second its value.
+                    For Each xNode As XmlNode In xElement.SelectNodes("add")
+                        ' Matches each add entry by position: the key first, then its value.
                         If xNode.Attributes(0).Value = KeyName Then
                             If xNode.Attributes(1).Value = KeyValue Then
                                 Dim FrmSetup As New FrmInitialSetup
