@@ -147,7 +147,7 @@ Public Class Data
         If UseTrust Then
             SQLCON = New SqlClient.SqlConnection(TrustConnStr)
         Else
-            SQLCON = New SqlClient.SqlConnection(connStr)
+            SQLCON = New SqlClient.SqlConnection(ConnStr)
         End If
 
         SQLCON.Open()
@@ -164,12 +164,12 @@ Public Class Data
     End Sub
 
     'Ejecuta Comandos de Inserción, modificación y borrado en la BD
-    Public Sub DoCammand(ByVal strsql As String)
+    Public Sub DoCommand(ByVal strsql As String)
         GetConfigData()
         If UseTrust Then
             SQLCON = New SqlClient.SqlConnection(TrustConnStr)
         Else
-            SQLCON = New SqlClient.SqlConnection(connStr)
+            SQLCON = New SqlClient.SqlConnection(ConnStr)
         End If
         SQLCON.Open()
         Try
@@ -238,7 +238,7 @@ Public Class Data
         If WHERE_CONDITION = "" Then
             strsql = "SELECT MAX (" & FIELD_NAME & ") + 1 AS IAPPCOUNT FROM " & TABLE_NAME
         Else
-            strsql = "SELECT MAX (" & FIELD_NAME & ") + 1 AS IAPPCOUNT FROM " & TABLE_NAME & " WHERE " & WHERE_COnDITION
+            strsql = "SELECT MAX (" & FIELD_NAME & ") + 1 AS IAPPCOUNT FROM " & TABLE_NAME & " WHERE " & WHERE_CONDITION
         End If
 
         DS_Read(strsql, "dsbefore_virtual")

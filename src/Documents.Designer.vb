@@ -40,7 +40,7 @@ Partial Class Documents
     Friend WithEvents AddToTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GoToTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClearTemporaryListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents pnlMyCompter As System.Windows.Forms.Panel
+    Friend WithEvents pnlMyComputer As System.Windows.Forms.Panel
     Friend WithEvents pnlRepository As System.Windows.Forms.Panel
     Friend WithEvents dgDocuments As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
@@ -73,7 +73,7 @@ Partial Class Documents
     Friend WithEvents btn_editDoc As BurtonSoftware.ThemeKit.ThemeButton
     Friend WithEvents btn_addComment As BurtonSoftware.ThemeKit.ThemeButton
     Friend WithEvents btnViewDocument As BurtonSoftware.ThemeKit.ThemeButton
-    Friend WithEvents cmsCkeckin As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsCheckin As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents LoadToRepositoryMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CancelEditingMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GetLastMenuItem As System.Windows.Forms.ToolStripMenuItem

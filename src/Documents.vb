@@ -88,7 +88,7 @@ Partial Public Class Documents
         Me.NppRepositories = New Ascend.Windows.Forms.NavigationPanePage
         Me.TreeViewRepository = New System.Windows.Forms.TreeView
         Me.TreeViewIcons = New System.Windows.Forms.ImageList(Me.components)
-        Me.pnlMyCompter = New System.Windows.Forms.Panel
+        Me.pnlMyComputer = New System.Windows.Forms.Panel
         Me.ThemeToolStrip1 = New BurtonSoftware.ThemeKit.ThemeToolStrip(Me.components)
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton
@@ -154,7 +154,7 @@ Partial Public Class Documents
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.cmsCkeckin = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.cmsCheckin = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.LoadToRepositoryMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CancelEditingMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.GetLastMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -170,7 +170,7 @@ Partial Public Class Documents
         Me.NppComputer.SuspendLayout()
         Me.cmnuFileOptions.SuspendLayout()
         Me.NppRepositories.SuspendLayout()
-        Me.pnlMyCompter.SuspendLayout()
+        Me.pnlMyComputer.SuspendLayout()
         Me.ThemeToolStrip1.SuspendLayout()
         Me.pnlRepository.SuspendLayout()
         CType(Me.dgDocuments, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -182,7 +182,7 @@ Partial Public Class Documents
         CType(Me.DGCOMMENTS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TBLDOCCOMMENTBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox2.SuspendLayout()
-        Me.cmsCkeckin.SuspendLayout()
+        Me.cmsCheckin.SuspendLayout()
         CType(Me.TBLDOCCATBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TBLDOCSUBCATBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -374,16 +374,16 @@ Partial Public Class Documents
         Me.TreeViewIcons.Images.SetKeyName(3, "File.ico")
         Me.TreeViewIcons.Images.SetKeyName(4, "My Fireworks Files XP2.ico")
         '
-        'pnlMyCompter
+        'pnlMyComputer
         '
-        Me.pnlMyCompter.Controls.Add(Me.lstvMyComputer)
-        Me.pnlMyCompter.Controls.Add(Me.ThemeToolStrip1)
-        Me.pnlMyCompter.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlMyCompter.Location = New System.Drawing.Point(245, 0)
-        Me.pnlMyCompter.Name = "pnlMyCompter"
-        Me.pnlMyCompter.Size = New System.Drawing.Size(763, 647)
-        Me.pnlMyCompter.TabIndex = 1
-        Me.pnlMyCompter.Visible = False
+        Me.pnlMyComputer.Controls.Add(Me.lstvMyComputer)
+        Me.pnlMyComputer.Controls.Add(Me.ThemeToolStrip1)
+        Me.pnlMyComputer.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlMyComputer.Location = New System.Drawing.Point(245, 0)
+        Me.pnlMyComputer.Name = "pnlMyComputer"
+        Me.pnlMyComputer.Size = New System.Drawing.Size(763, 647)
+        Me.pnlMyComputer.TabIndex = 1
+        Me.pnlMyComputer.Visible = False
         '
         'ThemeToolStrip1
         '
@@ -1048,11 +1048,11 @@ Partial Public Class Documents
         Me.Label1.TabIndex = 2
         Me.Label1.Text = "Document Repository"
         '
-        'cmsCkeckin
+        'cmsCheckin
         '
-        Me.cmsCkeckin.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadToRepositoryMenuItem, Me.CancelEditingMenuItem, Me.GetLastMenuItem})
-        Me.cmsCkeckin.Name = "cmsCkeckin"
-        Me.cmsCkeckin.Size = New System.Drawing.Size(246, 70)
+        Me.cmsCheckin.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadToRepositoryMenuItem, Me.CancelEditingMenuItem, Me.GetLastMenuItem})
+        Me.cmsCheckin.Name = "cmsCheckin"
+        Me.cmsCheckin.Size = New System.Drawing.Size(246, 70)
         '
         'LoadToRepositoryMenuItem
         '
@@ -1111,7 +1111,7 @@ Partial Public Class Documents
         '
         Me.ClientSize = New System.Drawing.Size(1008, 647)
         Me.Controls.Add(Me.pnlRepository)
-        Me.Controls.Add(Me.pnlMyCompter)
+        Me.Controls.Add(Me.pnlMyComputer)
         Me.Controls.Add(Me.VirtualMnu)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "Documents"
@@ -1124,8 +1124,8 @@ Partial Public Class Documents
         Me.NppComputer.ResumeLayout(False)
         Me.cmnuFileOptions.ResumeLayout(False)
         Me.NppRepositories.ResumeLayout(False)
-        Me.pnlMyCompter.ResumeLayout(False)
-        Me.pnlMyCompter.PerformLayout()
+        Me.pnlMyComputer.ResumeLayout(False)
+        Me.pnlMyComputer.PerformLayout()
         Me.ThemeToolStrip1.ResumeLayout(False)
         Me.ThemeToolStrip1.PerformLayout()
         Me.pnlRepository.ResumeLayout(False)
@@ -1140,7 +1140,7 @@ Partial Public Class Documents
         CType(Me.DGCOMMENTS, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBLDOCCOMMENTBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
-        Me.cmsCkeckin.ResumeLayout(False)
+        Me.cmsCheckin.ResumeLayout(False)
         CType(Me.TBLDOCCATBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TBLDOCSUBCATBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -1206,7 +1206,7 @@ Partial Public Class Documents
 
     Private Sub VirtualMnu_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VirtualMnu.SelectedIndexChanged
         Dim computer As Boolean = VirtualMnu.SelectedNavigationPage Is NppComputer
-        pnlMyCompter.Visible = computer
+        pnlMyComputer.Visible = computer
         pnlRepository.Visible = Not computer
     End Sub
 
@@ -1300,7 +1300,7 @@ Partial Public Class Documents
         TbL_DOCTableAdapter1.Update(row)
         checkedOutId = row.DOC_ID
         workingFile = WriteDocument(Path.Combine(Path.GetTempPath(), "VirtualDesk", "Work"), row)
-        btn_editDoc.DropDown = cmsCkeckin
+        btn_editDoc.DropDown = cmsCheckin
         RefreshDocuments()
         Return workingFile
     End Function

@@ -31,7 +31,7 @@ Partial Class FrmBackup
         Me.btn_Cancel = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.chkZipFile = New System.Windows.Forms.CheckBox
-        Me.chkBakFilt = New System.Windows.Forms.CheckBox
+        Me.chkBakFile = New System.Windows.Forms.CheckBox
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -98,7 +98,7 @@ Partial Class FrmBackup
         Me.GroupBox1.BackColor = System.Drawing.Color.Transparent
         Me.GroupBox1.Controls.Add(Me.chkZipFile)
         Me.GroupBox1.Controls.Add(Me.btn_Cancel)
-        Me.GroupBox1.Controls.Add(Me.chkBakFilt)
+        Me.GroupBox1.Controls.Add(Me.chkBakFile)
         Me.GroupBox1.Controls.Add(Me.btn_DoBackup)
         Me.GroupBox1.Location = New System.Drawing.Point(15, 71)
         Me.GroupBox1.Name = "GroupBox1"
@@ -119,17 +119,17 @@ Partial Class FrmBackup
         Me.chkZipFile.Text = "Make Compress File and save "
         Me.chkZipFile.UseVisualStyleBackColor = True
         '
-        'chkBakFilt
+        'chkBakFile
         '
-        Me.chkBakFilt.AutoSize = True
-        Me.chkBakFilt.Checked = True
-        Me.chkBakFilt.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.chkBakFilt.Location = New System.Drawing.Point(6, 19)
-        Me.chkBakFilt.Name = "chkBakFilt"
-        Me.chkBakFilt.Size = New System.Drawing.Size(97, 17)
-        Me.chkBakFilt.TabIndex = 0
-        Me.chkBakFilt.Text = "Create bak File"
-        Me.chkBakFilt.UseVisualStyleBackColor = True
+        Me.chkBakFile.AutoSize = True
+        Me.chkBakFile.Checked = True
+        Me.chkBakFile.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkBakFile.Location = New System.Drawing.Point(6, 19)
+        Me.chkBakFile.Name = "chkBakFile"
+        Me.chkBakFile.Size = New System.Drawing.Size(97, 17)
+        Me.chkBakFile.TabIndex = 0
+        Me.chkBakFile.Text = "Create bak File"
+        Me.chkBakFile.UseVisualStyleBackColor = True
         '
         'FrmBackup
         '
@@ -163,5 +163,5 @@ Partial Class FrmBackup
     Friend WithEvents btn_Cancel As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents chkZipFile As System.Windows.Forms.CheckBox
-    Friend WithEvents chkBakFilt As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBakFile As System.Windows.Forms.CheckBox
 End Class

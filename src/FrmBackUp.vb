@@ -20,7 +20,7 @@ Public Class FrmBackup
         Dim lBackupMgr As New BackupManager
 
         ' A failed .bak step ends the click, so no compressed copy is attempted.
-        If Me.chkBakFilt.Checked = True Then
+        If Me.chkBakFile.Checked = True Then
             Try
                 lBackupMgr.BackupDB(Me.txtBackupName.Text, CDate(Me.txtBackupDate.Text))
             Catch ex As Exception

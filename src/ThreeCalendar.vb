@@ -45,14 +45,14 @@ Public Class ThreeCalendar
     End Function
 
     ''' <summary>
-    ''' True when CurrentMoth is one of the 31-day months 1, 3, 5, 7, 8, 10 or 12.
+    ''' True when CurrentMonth is one of the 31-day months 1, 3, 5, 7, 8, 10 or 12.
     ''' </summary>
-    Public Function getMothDays(ByVal CurrentMoth As Integer) As Boolean
+    Public Function IsThirtyOneDayMonth(ByVal CurrentMonth As Integer) As Boolean
         Dim thirtyoneDayMonth As String = "1,3,5,7,8,10,12"
         Dim monthday As String() = thirtyoneDayMonth.Split(",")
         Dim i As Integer
         For i = 0 To monthday.Length - 1
-            If monthday(i) = CurrentMoth Then
+            If monthday(i) = CurrentMonth Then
                 Return True
             End If
         Next
@@ -65,7 +65,7 @@ Public Class ThreeCalendar
     ''' </summary>
     Public Function GetDaysBeforeAfter(ByVal CurrDay As Integer, ByVal CurrentMonth As Integer) As String
         Dim BeforeAfterDays As String = Nothing
-        If getMothDays(CurrentMonth) Then
+        If IsThirtyOneDayMonth(CurrentMonth) Then
             If CurrDay = 31 Then
                 BeforeAfterDays = "1" & "," & "30"
             ElseIf CurrDay = 1 Then

@@ -47,7 +47,7 @@ Public Class DataAccessTests
     <Fact>
     Public Sub CommandsAndReadsRunAgainstTheDatabase()
         Dim data As New Data
-        data.DoCammand("INSERT INTO TBL_DOC_CAT (DOC_CAT_TYPE, DOC_CAT_DESC, DOC_CAT_ACTIVE) VALUES ('data-read', 'by Data', 1)")
+        data.DoCommand("INSERT INTO TBL_DOC_CAT (DOC_CAT_TYPE, DOC_CAT_DESC, DOC_CAT_ACTIVE) VALUES ('data-read', 'by Data', 1)")
         Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
         data.DS_StoreProcedure("UPDATE TBL_DOC_CAT SET DOC_CAT_DESC = 'by procedure' WHERE DOC_CAT_TYPE = 'data-read'")
         Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
@@ -60,7 +60,7 @@ Public Class DataAccessTests
         Assert.Equal(1, data.DSdata.Tables("Categories").Rows.Count)
         Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
 
-        Assert.ThrowsAny(Of Exception)(Sub() data.DoCammand("INSERT INTO NO_SUCH_TABLE VALUES (1)"))
+        Assert.ThrowsAny(Of Exception)(Sub() data.DoCommand("INSERT INTO NO_SUCH_TABLE VALUES (1)"))
         Assert.Equal(ConnectionState.Closed, data.SQLCON.State)
 
         Dim combo As New ComboBox

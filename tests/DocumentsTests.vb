@@ -37,7 +37,7 @@ Public Class DocumentsTests
     <Fact>
     Public Sub ThePagesShowTheirPanels()
         _form.VirtualMnu.SelectedNavigationPage = _form.NppComputer
-        Assert.True(_form.pnlMyCompter.Visible)
+        Assert.True(_form.pnlMyComputer.Visible)
         Assert.False(_form.pnlRepository.Visible)
 
         _form.VirtualMnu.SelectedNavigationPage = _form.NppRepositories
@@ -69,7 +69,7 @@ Public Class DocumentsTests
         Dim id As Integer = Current("screen-checkout", Content(2000))
         Dim file As String = _form.CheckOut()
         Assert.Equal(Content(2000), IO.File.ReadAllBytes(file))
-        Assert.Same(_form.cmsCkeckin, _form.btn_editDoc.DropDown)
+        Assert.Same(_form.cmsCheckin, _form.btn_editDoc.DropDown)
         Assert.Null(_form.CheckOut())
 
         IO.File.WriteAllText(file, "edited")
