@@ -13,24 +13,24 @@ Public Class BackupManager
     ''' over. Keys that are absent leave the field at its previous value.
     ''' </summary>
     Public Function GetConfigData() As Boolean
-        Dim docpath As System.Xml.XmlDocument = New System.Xml.XmlDocument
-        docpath.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
-        For Each Node As System.Xml.XmlNode In docpath.DocumentElement
-            If Node.Name = "appSettings" Then
-                For Each n1 As System.Xml.XmlNode In Node.SelectNodes("add")
-                    Dim x As String = n1.Attributes(0).Value
-                    If x = "Database" Then
-                        databasename = n1.Attributes(1).Value
-                    ElseIf x = "DatabaseUser" Then
-                        UserName = n1.Attributes(1).Value
-                    ElseIf x = "DatabasePassword" Then
-                        Password = New Encrypt().decryption(n1.Attributes(1).Value)
-                    ElseIf x = "DatabaseServer" Then
-                        sqlServer = n1.Attributes(1).Value
-                    ElseIf x = "SQLServerBackupDirectory" Then
-                        SQLServerBackupDirectory = n1.Attributes(1).Value
-                    ElseIf x = "SQLServerDataDirectory" Then
-                        SQLServerDataDirectory = n1.Attributes(1).Value
+        Dim xmlDoc As System.Xml.XmlDocument = New System.Xml.XmlDocument
+        xmlDoc.Load(AppDomain.CurrentDomain.SetupInformation.ConfigurationFile)
+        For Each element As System.Xml.XmlNode In xmlDoc.DocumentElement
+            If element.Name = "appSettings" Then
+                For Each node As System.Xml.XmlNode In element.SelectNodes("add")
+                    Dim key As String = node.Attributes(0).Value
+                    If key = "Database" Then
+                        databasename = node.Attributes(1).Value
+                    ElseIf key = "DatabaseUser" Then
+                        UserName = node.Attributes(1).Value
+                    ElseIf key = "DatabasePassword" Then
+                        Password = New Encrypt().decryption(node.Attributes(1).Value)
+                    ElseIf key = "DatabaseServer" Then
+                        sqlServer = node.Attributes(1).Value
+                    ElseIf key = "SQLServerBackupDirectory" Then
+                        SQLServerBackupDirectory = node.Attributes(1).Value
+                    ElseIf key = "SQLServerDataDirectory" Then
+                        SQLServerDataDirectory = node.Attributes(1).Value
                     End If
                 Next
             End If
@@ -117,14 +117,13 @@ Public Class BackupManager
         objServer.DisConnect()
     End Function
     Public Function CreateZipFiles(ByVal OUTPATH As String, ByVal filename As String) As Boolean
-        Dim zipfilename As String = filename
         Dim detached As Boolean = False
         Try
             'here call detachdb.
             DetachDb()
             detached = True
             Dim filenametozip As String = SQLServerDataDirectory & databasename & ".mdf"
-            Dim outPathname As String = IO.Path.Combine(OUTPATH, zipfilename & ".zip")
+            Dim outPathname As String = IO.Path.Combine(OUTPATH, filename & ".zip")
             If outPathname.Length = 0 Then
                 MessageBox.Show("No name specified", "Zip file name error")
                 Return False
@@ -137,14 +136,13 @@ Public Class BackupManager
             zipOut.SetLevel(9)
 
             'open input file and read all bytes into buff.
-            Dim entryName = filenametozip
             Dim fs2 As IO.FileStream = IO.File.OpenRead(filenametozip)
             ' The whole data file is held in memory, so memory use grows with the database size.
             Dim buffer(fs2.Length - 1) As Byte
             fs2.Read(buffer, 0, buffer.Length)
 
             'now create a new ZipEntry with current filename as the name.
-            Dim entry As New ICSharpCode.SharpZipLib.Zip.ZipEntry(entryName)
+            Dim entry As New ICSharpCode.SharpZipLib.Zip.ZipEntry(filenametozip)
             entry.DateTime = Date.Now 'set date/time stamp.
             ' Size is set before PutNextEntry so the entry header carries it.
             entry.Size = fs2.Length  'need to set file size.

@@ -139,9 +139,6 @@ Public Class Data
     'Buscar los datos de la BD y los llena en un DataSet
     Public Sub DS_Read(ByVal strsql As String, ByVal DSName As String)
 
-        Dim consult As Integer = 0, order As Integer = 0
-        Dim Nivel As Integer
-
         GetConfigData()
 
         If UseTrust Then

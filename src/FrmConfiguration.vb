@@ -169,12 +169,12 @@ Public Class FrmConfiguration
         If dgConfiguration.Rows(e.RowIndex).Cells(0).Value = "DatabasePassword" Then
 
             doCrypt = New Encrypt
-            Dim x As String
-            x = dgConfiguration.Rows(e.RowIndex).Cells(1).Value
+            Dim password As String
+            password = dgConfiguration.Rows(e.RowIndex).Cells(1).Value
             ' A value with more than three hyphen-separated parts is taken as still encrypted and
             ' is decrypted so the user edits plain text.
-            If x.Split("-").Length > 3 Then
-                dgConfiguration.Rows(e.RowIndex).Cells(1).Value = doCrypt.decryption(x)
+            If password.Split("-").Length > 3 Then
+                dgConfiguration.Rows(e.RowIndex).Cells(1).Value = doCrypt.decryption(password)
             End If
         End If
 
@@ -188,12 +188,12 @@ Public Class FrmConfiguration
         If dgConfiguration.Rows(e.RowIndex).Cells(0).Value = "DatabasePassword" Then
 
             doCrypt = New Encrypt
-            Dim x As String
-            x = dgConfiguration.Rows(e.RowIndex).Cells(1).Value
-            dgConfiguration.Rows(e.RowIndex).Cells(1).Value = doCrypt.encryption(x)
+            Dim password As String
+            password = dgConfiguration.Rows(e.RowIndex).Cells(1).Value
+            dgConfiguration.Rows(e.RowIndex).Cells(1).Value = doCrypt.encryption(password)
             ' The cell shows the encrypted text; UpdateAppSettings encrypts the typed value once
             ' before writing it.
-            UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, x)
+            UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, password)
         Else
             UpdateAppSettings(dgConfiguration.Rows(e.RowIndex).Cells(0).Value, dgConfiguration.Rows(e.RowIndex).Cells(1).Value)
         End If

@@ -11,8 +11,8 @@ Public Class FrmRestore
         bkoptions.GetConfigData()
 
         ' Items are appended, never cleared, so this fills the list once per load.
-        For Each tmp As String In Directory.GetFiles(bkoptions.SQLServerBackupDirectory, "*.bak")
-            Dim FileInf As New FileInfo(tmp)
+        For Each backupFile As String In Directory.GetFiles(bkoptions.SQLServerBackupDirectory, "*.bak")
+            Dim FileInf As New FileInfo(backupFile)
             Dim lstitem As New ListViewItem
             lstitem.Text = FileInf.Name
             lstitem.Tag = FileInf.FullName

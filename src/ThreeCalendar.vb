@@ -14,7 +14,6 @@ Public Class ThreeCalendar
         DoChange = False
         Dim AfterDate As String
         Dim BeforeDate As String
-        Dim isLeapYear As Boolean = False
         Dim day As Integer = DatePart(DateInterval.Day, CurrentDate)
         Dim month As Integer = DatePart(DateInterval.Month, CurrentDate)
         Dim year As Integer = DatePart(DateInterval.Year, CurrentDate)

@@ -133,8 +133,7 @@ Public Class clsCategories
 		s.Serialize(ms, Me)
 		' The bytes are decoded as ASCII, so any non-ASCII character in the type or description
 		' comes back as "?".
-		Dim sXml As String = System.Text.Encoding.ASCII.GetString(ms.ToArray())
-		Return sXml
+		Return System.Text.Encoding.ASCII.GetString(ms.ToArray())
 	End Function
 
 	''' <summary>

@@ -49,17 +49,13 @@ Public Class clsOfficeCheck
         Dim sKeyValue As String = String.Empty
         Select Case _component
             Case OfficeComponent.Word
-                sApp = ("winword.exe")
-                Exit Select
+                sApp = "winword.exe"
             Case OfficeComponent.Excel
-                sApp = ("excel.exe")
-                Exit Select
+                sApp = "excel.exe"
             Case OfficeComponent.PowerPoint
-                sApp = ("powerpnt.exe")
-                Exit Select
+                sApp = "powerpnt.exe"
             Case OfficeComponent.Outlook
-                sApp = ("outlook.exe")
-                Exit Select
+                sApp = "outlook.exe"
         End Select
         ' Determine where to attempt to access the registry hive.
         registryKey = Registry.CurrentUser

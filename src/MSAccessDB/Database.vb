@@ -184,7 +184,7 @@ Public Class Database
             'Throw generic exception
             Throw
         End Try
-        Return (lValue)
+        Return lValue
 
     End Function
 #End Region
@@ -231,7 +231,7 @@ Public Class Database
     ''' Same as above, keeping the table name that Fill assigns.
     ''' </summary>
     Public Function ExecuteAndReturnDataSet(ByVal pQuery As String, ByRef pParams As ParameterCollection) As DataSet
-        Return (ExecuteAndReturnDataSet(pQuery, pParams, ""))
+        Return ExecuteAndReturnDataSet(pQuery, pParams, "")
     End Function
     ''' <summary>
     ''' The reader needs pConnection to stay open. The caller must close the reader and the
